@@ -17,29 +17,30 @@ Public Class About
         info.Size = New Size(336, 72)
         info.Text = "Version " & version & vbCrLf & copyright & vbCrLf & vbCrLf & _
                     mail.Replace("mailto:", "") & vbCrLf & hp
-        Dim ok As New Button
-        ok.Location = New Point(273, 118)
-        ok.Size = New Size(75, 24)
-        ok.Text = "OK"
-        ok.DialogResult = DialogResult.OK
         Me.Controls.Add(title)
         Me.Controls.Add(info)
-        Me.Controls.Add(ok)
-        Me.AcceptButton = ok
-        Me.ClientSize = New Size(360, 154)
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.MaximizeBox = False
-        Me.MinimizeBox = False
-        Me.ShowInTaskbar = False
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.Text = "About"
-        ScaleDialog(Me, f)
+        LayOutDialog(Me, "About", New Size(360, 154), f)
     End Sub
 
     ''' <summary>
-    ''' Scales a dialog and the fonts of its controls by f, as Form1 scales itself.
+    ''' Gives a dialog its OK button in the lower right corner, a fixed frame and its title, then
+    ''' scales it and the fonts of its controls by f, as Form1 scales itself.
     ''' </summary>
-    Friend Shared Sub ScaleDialog(ByVal dialog As Form, ByVal f As Single)
+    Friend Shared Sub LayOutDialog(ByVal dialog As Form, ByVal title As String, ByVal size As Size, ByVal f As Single)
+        Dim ok As New Button
+        ok.Location = New Point(size.Width - 87, size.Height - 36)
+        ok.Size = New Size(75, 24)
+        ok.Text = "OK"
+        ok.DialogResult = DialogResult.OK
+        dialog.Controls.Add(ok)
+        dialog.AcceptButton = ok
+        dialog.ClientSize = size
+        dialog.FormBorderStyle = FormBorderStyle.FixedDialog
+        dialog.MaximizeBox = False
+        dialog.MinimizeBox = False
+        dialog.ShowInTaskbar = False
+        dialog.StartPosition = FormStartPosition.CenterParent
+        dialog.Text = title
         dialog.Scale(New SizeF(f, f))
         For Each ctrl As Control In dialog.Controls
             ctrl.Font = New Font(ctrl.Font.Name, f * ctrl.Font.Size, ctrl.Font.Style)
