@@ -29,7 +29,7 @@ Namespace Toub.Sound.Midi
         End Sub
 
         ''' <summary>
-        ''' Reads the header and the first track of the file; whatever follows that track is not read.
+        ''' Reads the file's header and tracks and keeps the first track; blocks after the tracks are not read.
         ''' </summary>
         Public Shared Function Import(ByVal path As String) As MidiSequence
             Dim file As New NA.MidiFile(path, False)
