@@ -65,7 +65,7 @@ Public Class Form1
         userFileName = userFileFolder & "\StyleTimeEditorUI.ini"
         userFile = New IO.FileInfo(userFileName)
         Dim oldUserFile As New IO.FileInfo(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\MusicFinderFileManagerData.ini")
-        If oldUserFile.Exists() Then
+        If oldUserFile.Exists() And Not IO.File.Exists(userFileName) Then
             oldUserFile.MoveTo(userFileName)
         End If
         Dim size As Integer

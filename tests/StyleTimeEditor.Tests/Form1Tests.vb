@@ -8,6 +8,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartOffersZeroToThirtyTwoAndOpensAtTheSavedSize()
+        ' A settings file left under the old name does not stop the start or replace the current one.
+        Dim oldFile As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "MusicFinderFileManagerData.ini")
+        IO.File.WriteAllText(oldFile, "4")
         Dim form As StyleTimeEditor.Form1 = ShowForm1("2")
         Try
             Dim boxes As ComboBox() = TimeSignatureBoxes(form)
@@ -21,6 +24,7 @@ Public Class Form1Tests
             Assert.InRange(form.Width, expected - 2, expected + 2)
         Finally
             form.Dispose()
+            IO.File.Delete(oldFile)
         End Try
     End Sub
 
