@@ -130,23 +130,25 @@ Public Class Form1
                 Next
                 rdr.Close()
             Catch
+                MessageBox.Show("Opening error")
                 Return
             End Try
             ' The file is read as a Standard MIDI File: a 14-byte header chunk, then the first
             ' "MTrk" chunk with a big-endian length at bytes 18-21. Adding 22 gives the first byte
             ' after that track. Only the low three length bytes are read, so the track must be
             ' shorter than 16 MiB. Example: length bytes 00 00 04 00 give 1024 + 22 = 1046.
-            extra_s = b(19) * 65536 + b(20) * 256 + b(21) + 22
-            ' b_tmp holds every byte after the first track; it is empty when the file ends there.
-            Dim b_tmp(b.Length - extra_s - 1) As Byte
-            For i As Integer = extra_s To b.Length - 1
-                b_tmp(i - extra_s) = b(i)
-            Next
-            extra = b_tmp
             Try
+                extra_s = b(19) * 65536 + b(20) * 256 + b(21) + 22
+                ' b_tmp holds every byte after the first track; it is empty when the file ends there.
+                Dim b_tmp(b.Length - extra_s - 1) As Byte
+                For i As Integer = extra_s To b.Length - 1
+                    b_tmp(i - extra_s) = b(i)
+                Next
+                extra = b_tmp
                 seq = Toub.Sound.Midi.MidiSequence.Import(fname)
                 div = seq.Division
             Catch
+                MessageBox.Show("Opening error")
                 Return
             End Try
             ' These defaults stand when the track has no tempo or time signature event. 500000

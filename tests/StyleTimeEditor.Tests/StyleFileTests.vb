@@ -17,10 +17,10 @@ Public Class StyleFileTests
         form.Dispose()
     End Sub
 
-    Private Function Open(ByVal name As String, ByVal content As Byte()) As String
+    Private Function Open(ByVal name As String, ByVal content As Byte(), ByVal ParamArray more As Action(Of Form)()) As String
         Dim path As String = IO.Path.Combine(folder, name)
         IO.File.WriteAllBytes(path, content)
-        ClickThrough(form, "OpenStyleToolStripMenuItem", ChooseFile(path))
+        ClickThrough(form, "OpenStyleToolStripMenuItem", {ChooseFile(path)}.Concat(more).ToArray())
         Return path
     End Function
 
@@ -38,7 +38,10 @@ Public Class StyleFileTests
     Public Sub OpenShowsTheStyleTimeSignatureAndRefusesAFileThatIsNotMidi()
         Open("style.sty", Style(MainAStyle & "  00 FF 06 0A 'Fill In AA'"))
         Assert.Equal(Enumerable.Repeat(3, 17), Boxes())
-        Open("zeros.sty", New Byte(63) {})
+        Dim shown As New List(Of String)
+        Open("zeros.sty", New Byte(63) {}, ReadMessage(shown))
+        Open("short.sty", New Byte(9) {}, ReadMessage(shown))
+        Assert.Equal({"Opening error", "Opening error"}, shown)
         Assert.Equal(Enumerable.Repeat(3, 17), Boxes())
     End Sub
 
