@@ -6,6 +6,11 @@ Public Class Form1
     Dim seq As Toub.Sound.Midi.MidiSequence
     Dim out_seq As Toub.Sound.Midi.MidiSequence
     Dim trk As Toub.Sound.Midi.MidiTrack
+    ''' <summary>
+    ''' The delta times of track 0 as opened. Save scales the events in place, so it starts each
+    ''' event from these.
+    ''' </summary>
+    Dim deltas As Integer()
     Dim out_trk As Toub.Sound.Midi.MidiTrack
     ''' <summary>
     ''' The default 4 matches the checked "/4" menu item and the "/ 4" labels in the designer.
@@ -159,8 +164,10 @@ Public Class Form1
             Dim has_tempo As Boolean = False
             Dim ti As Integer
             trk = seq.GetTracks(0)
+            ReDim deltas(trk.Events.Count - 1)
             For i As Integer = 0 To trk.Events.Count - 1
                 Dim e1 As Toub.Sound.Midi.MidiEvent = trk.Events(i)
+                deltas(i) = e1.DeltaTime
                 ti += e1.DeltaTime
                 Dim ts As Toub.Sound.Midi.TimeSignature
                 If TypeOf (e1) Is Toub.Sound.Midi.TimeSignature Then
@@ -215,6 +222,7 @@ Public Class Form1
             Dim nexttempo As Integer = def_tempo
             For i As Integer = 0 To trk.Events.Count - 1
                 Dim e1 As Toub.Sound.Midi.MidiEvent = trk.Events(i)
+                e1.DeltaTime = deltas(i)
                 t_abs += e1.DeltaTime
                 If TypeOf (e1) Is Toub.Sound.Midi.NoteOn Then
                     run = False
@@ -241,9 +249,11 @@ Public Class Form1
                                 mark.DeltaTime = div - (barend Mod div)
                             End If
                         End If
+                    Else
+                        mark.DeltaTime = tscale * mark.DeltaTime
                     End If
-                    ' Section markers carry the padded delta set above. Other markers keep their
-                    ' original, unscaled delta.
+                    ' Section markers carry the padded delta set above. Other markers are scaled
+                    ' like the notes around them.
                     out_trk.Events.Add(mark)
                     barend += mark.DeltaTime
                     If Array.IndexOf(stylepart_names, mark.Text) <> -1 Then
@@ -313,9 +323,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Maps a section marker name to the combo box placed beside its label. "Fill In BA" reads the
-    ''' box labelled "Break BA". It returns -1 when nothing is selected, and 0 for any other name,
-    ''' including "Fill In AB".
+    ''' Maps a section marker name to the combo box placed beside its label. "Fill In BA" and
+    ''' "Fill In AB" read the box labelled "Break BA". It returns -1 when nothing is selected, and 0
+    ''' for any other name.
     ''' </summary>
     Public Function getStatus(ByVal part As String) As Integer
         Select Case part
@@ -335,7 +345,7 @@ Public Class Form1
                 Return Combobox15.SelectedIndex
             Case "Fill In DD"
                 Return Combobox13.SelectedIndex
-            Case "Fill In BA"
+            Case "Fill In BA", "Fill In AB"
                 Return Combobox11.SelectedIndex
             Case "Intro A"
                 Return Combobox29.SelectedIndex

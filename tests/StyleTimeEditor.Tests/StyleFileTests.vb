@@ -51,11 +51,17 @@ Public Class StyleFileTests
         Dim saved As Byte() = IO.File.ReadAllBytes(Save("out4.sty"))
         Assert.Equal(Style("00 FF 58 04 03 02 18 08  00 FF 51 03 07 A1 20  8B 20 FF 06 06 'Main A'  00 FF 51 03 05 B8 D8  " &
                            "00 90 3C 64  85 00 80 3C 00  00 FF 2F 00"), saved)
-        Open("style.sty", Style(MainAStyle))
+        ' Saving again without reopening starts from the style as it was opened.
         ClickThrough(form, "ToolStripMenuItem4")
         saved = IO.File.ReadAllBytes(Save("out8.sty"))
         Assert.Equal(Style("00 FF 58 04 03 02 18 08  00 FF 51 03 07 A1 20  8B 20 FF 06 06 'Main A'  00 FF 51 03 02 DC 6C  " &
                            "00 90 3C 64  8A 00 80 3C 00  00 FF 2F 00"), saved)
+        ' Fill In AB is timed from the Break BA box: 6/8 gives the same timing as 3/4.
+        Open("ab.sty", Style(MainAStyle.Replace("06 06 'Main A'", "06 0A 'Fill In AB'")))
+        CType(Member(form, "Combobox11"), ComboBox).SelectedIndex = 6
+        saved = IO.File.ReadAllBytes(Save("outab.sty"))
+        Assert.Equal(Style("00 FF 58 04 03 02 18 08  00 FF 51 03 07 A1 20  8B 20 FF 06 0A 'Fill In AB'  00 FF 51 03 05 B8 D8  " &
+                           "00 90 3C 64  85 00 80 3C 00  00 FF 2F 00"), saved)
     End Sub
 
     <Fact>
@@ -74,7 +80,7 @@ Public Class StyleFileTests
     Public Sub SaveAlignsSectionsToBarsAndBeatsAndCarriesATempoSetAfterAMarker()
         ' Open takes the first tempo and the last time signature (3/4); Save writes only the first
         ' (4/4). The tempo after Main A is not copied: Fill In AA and Main B are timed from it.
-        ' Fill In AA falls on a bar, Main B is padded to the next beat, and the other marker keeps its delta.
+        ' Fill In AA falls on a bar, Main B is padded to the next beat, and the other marker's delta is scaled like the notes'.
         Open("style.sty", Style("00 FF 58 04 04 02 18 08  00 FF 51 03 07 A1 20  00 FF 06 06 'Main A'  00 FF 51 03 09 27 C0  " &
                                 "00 90 3C 64  88 38 80 3C 00  00 FF 06 0A 'Fill In AA'  00 90 3E 64  83 60 80 3E 00  " &
                                 "64 FF 06 06 'Phrase'  00 FF 58 04 03 02 18 08  00 FF 06 06 'Main B'  00 FF 2F 00"))
@@ -82,7 +88,7 @@ Public Class StyleFileTests
         Dim saved As Byte() = IO.File.ReadAllBytes(Save("out.sty"))
         Assert.Equal(Style("00 FF 58 04 04 02 18 08  00 FF 51 03 07 A1 20  8B 20 FF 06 06 'Main A'  00 FF 51 03 05 B8 D8  " &
                            "00 90 3C 64  8B 20 80 3C 00  00 FF 06 0A 'Fill In AA'  00 FF 51 03 08 3D 60  00 90 3E 64  " &
-                           "84 15 80 3E 00  64 FF 06 06 'Phrase'  82 47 FF 06 06 'Main B'  00 FF 51 03 08 3D 60  00 FF 2F 00"), saved)
+                           "84 15 80 3E 00  6F FF 06 06 'Phrase'  82 3C FF 06 06 'Main B'  00 FF 51 03 08 3D 60  00 FF 2F 00"), saved)
     End Sub
 
 End Class
