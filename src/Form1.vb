@@ -205,6 +205,10 @@ Public Class Form1
 
     Private Sub SaveStyleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveStyleToolStripMenuItem.Click
         'Save to a Yamaha style (.sty) file
+        If seq Is Nothing Then
+            MessageBox.Show("Please open a style first.")
+            Return
+        End If
         SaveFileDialog1.Title = "Save Style File"
         SaveFileDialog1.FileName = fname
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then

@@ -65,7 +65,10 @@ Public Class StyleFileTests
     End Sub
 
     <Fact>
-    Public Sub SaveNamesASectionWithoutAValidSelectionAndWritesNothing()
+    Public Sub SaveAsksForAStyleFirstAndNamesASectionWithoutAValidSelectionAndWritesNothing()
+        Dim asked As New List(Of String)
+        ClickThrough(form, "SaveStyleToolStripMenuItem", ReadMessage(asked))
+        Assert.Equal({"Please open a style first."}, asked)
         Open("style.sty", Style(MainAStyle))
         For Each selection As Integer In {0, -1}
             CType(Member(form, "Combobox1"), ComboBox).SelectedIndex = selection
