@@ -537,13 +537,12 @@ Public Class Form1
         'All fonts in control array is magnified by f
         Dim ctrl As Control
         For Each ctrl In Me.Controls
-            ' This local fname hides the field that holds the style path.
-            Dim fname As String = ctrl.Font.Name
+            Dim fontName As String = ctrl.Font.Name
             Dim fsize As Single = ctrl.Font.Size
             If ctrl.Font.Bold Then
-                ctrl.Font = New Font(fname, f * fsize, FontStyle.Bold)
+                ctrl.Font = New Font(fontName, f * fsize, FontStyle.Bold)
             Else
-                ctrl.Font = New Font(fname, f * fsize)
+                ctrl.Font = New Font(fontName, f * fsize)
             End If
         Next
         'Position the form centrally
