@@ -162,13 +162,11 @@ Public Class Form1
             def_tempo = 500000
             beats = 4
             Dim has_tempo As Boolean = False
-            Dim ti As Integer
             trk = seq.GetTracks(0)
             ReDim deltas(trk.Events.Count - 1)
             For i As Integer = 0 To trk.Events.Count - 1
                 Dim e1 As Toub.Sound.Midi.MidiEvent = trk.Events(i)
                 deltas(i) = e1.DeltaTime
-                ti += e1.DeltaTime
                 Dim ts As Toub.Sound.Midi.TimeSignature
                 If TypeOf (e1) Is Toub.Sound.Midi.TimeSignature Then
                     ts = CType(e1, Toub.Sound.Midi.TimeSignature)
@@ -218,7 +216,6 @@ Public Class Form1
             out_seq = New Toub.Sound.Midi.MidiSequence(0, div)
             out_trk = New Toub.Sound.Midi.MidiTrack
             trk = seq.GetTracks(0)
-            Dim t_abs As Integer
             Dim barend As Integer
             Dim run As Boolean
             Dim part_ts As Boolean
@@ -227,7 +224,6 @@ Public Class Form1
             For i As Integer = 0 To trk.Events.Count - 1
                 Dim e1 As Toub.Sound.Midi.MidiEvent = trk.Events(i)
                 e1.DeltaTime = deltas(i)
-                t_abs += e1.DeltaTime
                 If TypeOf (e1) Is Toub.Sound.Midi.NoteOn Then
                     run = False
                 End If
